@@ -1,0 +1,3 @@
+Partial Public Class Template_Meisai
+
+End Class
