@@ -6,7 +6,7 @@ here=$(cd "$(dirname "$0")" && pwd)
 if [ "$(id -u)" = 0 ]; then pg() { runuser -u postgres -- psql -v ON_ERROR_STOP=1 -q "$@"; }
 else pg() { sudo -u postgres psql -v ON_ERROR_STOP=1 -q "$@"; }; fi
 
-if [ "${1:-}" = "--reset" ]; then pg -c "DROP DATABASE IF EXISTS h2803kc"; fi
+if [ "${1:-}" = "--reset" ]; then pg -c "DROP DATABASE IF EXISTS h2803kc WITH (FORCE)"; fi
 if [ -z "$(pg -tAc "SELECT 1 FROM pg_roles WHERE rolname = 'h2803kc'")" ]; then
   pg -c "CREATE ROLE h2803kc LOGIN PASSWORD 'h2803kc'"
 fi

@@ -31,20 +31,24 @@ Public Class ReportTests
         Return objPage.Items.Select(Function(t) t.Text).ToList()
     End Function
 
-    ''' <summary>Types a file name into the save dialog and presses its save button (or its cancel button).</summary>
-    Private Function SaveAs(strName As String) As Form
-        Dim dlgSave As Form = Nothing
+    ''' <summary>
+    ''' Presses F7 and answers the save dialog: Nothing cancels it, "" saves under the name it suggests,
+    ''' any other name is typed in and saved. Returns the dialog's title and the name it suggested.
+    ''' </summary>
+    Private Function SaveAs(strName As String) As String()
+        Dim strShown() As String = Nothing
         OnDialog(Sub() PressKey(frm, Keys.F7),
                  Sub(dlg)
-                     dlgSave = dlg
+                     Dim cboName As ComboBox = FindControls(Of ComboBox)(dlg).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
+                     strShown = {dlg.Text, cboName.Text}
                      If strName Is Nothing Then
                          dlg.CancelButton.PerformClick()
                      Else
-                         FindControls(Of ComboBox)(dlg).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = strName
+                         If strName <> "" Then cboName.Text = strName
                          dlg.AcceptButton.PerformClick()
                      End If
                  End Sub)
-        Return dlgSave
+        Return strShown
     End Function
 
     <Test>
@@ -80,12 +84,10 @@ Public Class ReportTests
     Public Sub F7_WritesThePdfOfTheGridRows()
         SearchTwentyRows()
         gstrIniPDF_PATH = mstrDir
-        Dim strFile As String = Path.Combine(mstrDir, "前受一覧.PDF")
 
-        Dim dlgSave As Form = SaveAs(strFile)
+        CollectionAssert.AreEqual({"前受問合せＰＤＦ書出し", "前受管理_H2803KC.PDF"}, SaveAs(""))
 
-        Assert.IsNotNull(dlgSave)
-        Assert.AreEqual("前受問合せＰＤＦ書出し", dlgSave.Text)
+        Dim strFile As String = Path.Combine(mstrDir, "前受管理_H2803KC.PDF")
         Assert.AreEqual("ＰＤＦを作成しました", frm.lblMessage.Text)
         Using pdf = PdfSharp.Pdf.IO.PdfReader.Open(strFile, PdfSharp.Pdf.IO.PdfDocumentOpenMode.Import)
             Assert.AreEqual(2, pdf.PageCount)

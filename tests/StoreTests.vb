@@ -68,15 +68,18 @@ Public Class StoreTests
         Assert.AreEqual("", frm.lblTenpoNM.Text)
     End Sub
 
+    Private Shared Sub PickDay(dlg As Form, strDay As String)
+        FindControls(Of Button)(dlg).First(Function(b) b.Visible AndAlso b.Text = strDay).PerformClick()
+    End Sub
+
     <Test>
     Public Sub Calendar_WritesThePickedDayThatTheSearchUses()
         SetFilters(frm, "2026/12/01", "2026/12/05")
         Dim dtmStart As Date
         Assert.IsTrue(OnDialog(Sub() PressKey(frm.txt日付From, Keys.Home),
                                Sub(dlg)
-                                   Dim cal As MonthCalendar = FindControls(Of MonthCalendar)(dlg).Single()
-                                   dtmStart = cal.SelectionStart
-                                   Raise(cal, "OnDateSelected", New DateRangeEventArgs(#12/2/2026#, #12/2/2026#))
+                                   dtmStart = DirectCast(dlg, frmCalendar).mdtmDate
+                                   PickDay(dlg, "2")
                                End Sub))
 
         Assert.AreEqual(#12/1/2026#, dtmStart)
@@ -84,9 +87,7 @@ Public Class StoreTests
         PressKey(frm, Keys.F11)
         Assert.AreEqual(2, frm.mrsDenp.Rows.Count)
 
-        Assert.IsTrue(OnDialog(Sub() Raise(frm.txt日付To, "OnDoubleClick", EventArgs.Empty),
-                               Sub(dlg) Raise(FindControls(Of MonthCalendar)(dlg).Single(), "OnDateSelected",
-                                              New DateRangeEventArgs(#12/4/2026#, #12/4/2026#))))
+        Assert.IsTrue(OnDialog(Sub() Raise(frm.txt日付To, "OnDoubleClick", EventArgs.Empty), Sub(dlg) PickDay(dlg, "4")))
         Assert.AreEqual("2026/12/04", frm.txt日付To.Text)
     End Sub
 
