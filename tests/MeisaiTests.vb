@@ -1,19 +1,15 @@
 <TestFixture>
 Public Class MeisaiTests
-
-    Private frm As frmH2803KC
+    Inherits MainWindowTests
 
     <SetUp>
     Public Sub SearchWaiting()
-        frm = StartMain()
         SetFilters(frm, "2026/12/01", "2026/12/05", strStatus:="0")
         PressKey(frm, Keys.F11)         ' rows: DENP 102, 103, 101
     End Sub
 
     <TearDown>
-    Public Sub CloseMain()
-        frm.Close()
-        frm.Dispose()
+    Public Sub ResetSettings()
         fncStartMain()
     End Sub
 

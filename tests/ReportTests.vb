@@ -3,21 +3,18 @@ Imports GrapeCity.ActiveReports
 
 <TestFixture>
 Public Class ReportTests
+    Inherits MainWindowTests
 
-    Private frm As frmH2803KC
     Private mstrDir As String
 
     <SetUp>
-    Public Sub OpenMain()
-        frm = StartMain()
+    Public Sub MakeFolder()
         mstrDir = Path.Combine(Path.GetTempPath(), "h2803kc-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(mstrDir)
     End Sub
 
     <TearDown>
-    Public Sub CloseMain()
-        frm.Close()
-        frm.Dispose()
+    Public Sub RemoveFolder()
         Directory.Delete(mstrDir, True)
     End Sub
 

@@ -1,18 +1,6 @@
 <TestFixture>
 Public Class SearchTests
-
-    Private frm As frmH2803KC
-
-    <SetUp>
-    Public Sub OpenMain()
-        frm = StartMain()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseMain()
-        frm.Close()
-        frm.Dispose()
-    End Sub
+    Inherits MainWindowTests
 
     Private Function Column(strCell As String) As String()
         Return Enumerable.Range(0, frm.mrsDenp.Rows.Count).Select(Function(i) CellText(frm, i, strCell)).ToArray()

@@ -1,18 +1,6 @@
 <TestFixture>
 Public Class StoreTests
-
-    Private frm As frmH2803KC
-
-    <SetUp>
-    Public Sub OpenMain()
-        frm = StartMain()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseMain()
-        frm.Close()
-        frm.Dispose()
-    End Sub
+    Inherits MainWindowTests
 
     <Test>
     Public Sub HomeInStoreBox_PickerPutsThePickedStore()

@@ -98,3 +98,21 @@ Module UiDriver
     End Function
 
 End Module
+
+''' <summary>Tests that open the main window before each test and close it after.</summary>
+Public MustInherit Class MainWindowTests
+
+    Protected frm As frmH2803KC
+
+    <SetUp>
+    Public Sub OpenMain()
+        frm = StartMain()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseMain()
+        frm.Close()
+        frm.Dispose()
+    End Sub
+
+End Class
