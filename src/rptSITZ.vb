@@ -17,9 +17,6 @@ Public Class rptSITZ
         PageHeader.Controls.Add(New GrapeCity.ActiveReports.TextBox With {
             .Text = "前受問合せ", .Location = New Point(0, 0), .Size = New Size(400, 30),
             .Font = New Font("MS UI Gothic", 16.0!, FontStyle.Bold)})
-        PageHeader.Controls.Add(New GrapeCity.ActiveReports.TextBox With {
-            .Text = Now.ToString("yyyy/MM/dd HH:mm"), .Location = New Point(objTemplate.Width - 200, 0),
-            .Size = New Size(200, 30), .Alignment = StringAlignment.Far})
 
         '列見出し
         Dim intHeadY As Integer = TITLE_HEIGHT

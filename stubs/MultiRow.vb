@@ -241,7 +241,6 @@ Namespace GrapeCity.Win.MultiRow
         Private ReadOnly mlstCells As New List(Of Cell)
 
         Friend Sub New(objTemplate As Template, intIndex As Integer)
-            Index = intIndex
             If objTemplate Is Nothing Then Return
             For Each objCell As Cell In objTemplate.Row.Cells
                 Dim objCopy As Cell = objCell.CopyForRow(intIndex)
@@ -249,8 +248,6 @@ Namespace GrapeCity.Win.MultiRow
                 If objCopy.Name <> "" Then mdicCells(objCopy.Name) = objCopy
             Next
         End Sub
-
-        Public ReadOnly Property Index As Integer
 
         Public ReadOnly Property Cells(strName As String) As Cell
             Get
@@ -308,11 +305,9 @@ Namespace GrapeCity.Win.MultiRow
     Public Class CellEventArgs
         Inherits EventArgs
         Public ReadOnly Property RowIndex As Integer
-        Public ReadOnly Property CellIndex As Integer
 
-        Public Sub New(intRowIndex As Integer, intCellIndex As Integer)
+        Public Sub New(intRowIndex As Integer)
             RowIndex = intRowIndex
-            CellIndex = intCellIndex
         End Sub
     End Class
 
@@ -443,12 +438,10 @@ Namespace GrapeCity.Win.MultiRow
             Dim intY As Integer = e.Y - HeaderHeight + mvsbScroll.Value
             Dim intRow As Integer = intY \ RowHeight
             If intRow >= Rows.Count Then Return
-            Dim cells As List(Of Cell) = Rows(intRow).AllCells
-            For i As Integer = 0 To cells.Count - 1
-                Dim rect As New Rectangle(cells(i).Location, cells(i).Size)
-                If TypeOf cells(i) Is ButtonCell AndAlso cells(i).Visible AndAlso
-                   rect.Contains(e.X, intY - intRow * RowHeight) Then
-                    RaiseEvent CellContentButtonClick(Me, New CellEventArgs(intRow, i))
+            For Each objCell As Cell In Rows(intRow).AllCells
+                If TypeOf objCell Is ButtonCell AndAlso objCell.Visible AndAlso
+                   New Rectangle(objCell.Location, objCell.Size).Contains(e.X, intY - intRow * RowHeight) Then
+                    RaiseEvent CellContentButtonClick(Me, New CellEventArgs(intRow))
                     Return
                 End If
             Next
