@@ -644,7 +644,7 @@ Public Class frmH2803KC
     Private Sub cboTenpo_DropDown(sender As Object, e As EventArgs) Handles cboTenpo.DropDown
 
         ' While the list is open, the combo is widened by the width of the name label so the
-        ' entries fit. DropDownClosed takes the same width off again.
+        ' entries fit. A pick or DropDownClosed takes the same width off again.
         cboTenpo.Width += lblTenpoNM.Width          'コンボボックスのデフォルトの幅を変更しない為
     End Sub
 
@@ -652,7 +652,11 @@ Public Class frmH2803KC
     '*　　機能：店舗コードコンボボックス閉じた時処理
     '****************************************************************
     Private Sub cboTenpo_DropDownClosed(sender As Object, e As EventArgs) Handles cboTenpo.DropDownClosed
-        cboTenpo.Width -= lblTenpoNM.Width          'コンボボックスのデフォルトの幅を変更しない為
+        ' A pick from the list has already taken the width off in SelectionChangeCommitted, so the
+        ' same guard keeps the combo from going under its design width of 20.
+        If (cboTenpo.Width - lblTenpoNM.Width) >= 20 Then
+            cboTenpo.Width -= lblTenpoNM.Width          'コンボボックスのデフォルトの幅を変更しない為
+        End If
         ' After the store list closes, focus goes to the From date.
         Me.ActiveControl = txt日付From
     End Sub

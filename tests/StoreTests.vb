@@ -36,13 +36,20 @@ Public Class StoreTests
     End Sub
 
     <Test>
-    Public Sub StoreCombo_PutsCodeAndNameAndMovesToFromDate()
+    Public Sub StoreCombo_PutsCodeAndNameAndMovesToFromDate_KeepsItsWidth()
+        Raise(frm.cboTenpo, "OnDropDown", EventArgs.Empty)
         frm.cboTenpo.SelectedIndex = 2
         Raise(frm.cboTenpo, "OnSelectionChangeCommitted", EventArgs.Empty)
+        Raise(frm.cboTenpo, "OnDropDownClosed", EventArgs.Empty)
 
         Assert.AreEqual("3", frm.txtTenpo.Text)
         Assert.AreEqual("郊外店", frm.lblTenpoNM.Text)
         Assert.AreSame(frm.txt日付From, frm.ActiveControl)
+        Assert.AreEqual(20, frm.cboTenpo.Width)
+
+        Raise(frm.cboTenpo, "OnDropDown", EventArgs.Empty)
+        Raise(frm.cboTenpo, "OnDropDownClosed", EventArgs.Empty)
+        Assert.AreEqual(20, frm.cboTenpo.Width)
     End Sub
 
     <Test>
