@@ -5,7 +5,7 @@ set -uo pipefail
 cd "$(dirname "$0")"
 db/setup.sh --reset || exit 1
 dotnet build tests -c Release -nologo -v q || exit 1
-runner=$(ls ~/.nuget/packages/nunit.consolerunner/3.16.3/tools/nunit3-console.exe)
+runner=$(dotnet nuget locals global-packages -l | sed "s/^global-packages: //")nunit.consolerunner/3.16.3/tools/nunit3-console.exe
 out=tests/bin/Release/net48
 # a display of its own, used once it accepts connections
 n=$((100 + $$ % 400)); while [ -e /tmp/.X$n-lock ]; do n=$((n + 1)); done
