@@ -38,12 +38,12 @@ Module modCommon
         End If
 
         Dim strLines() As String = IO.File.ReadAllLines(strPath)
-        Dim strValue As String = ""
         Dim dicValue As New Dictionary(Of String, String)
         For Each strKey As String In {"H2803KC/KAISYA", "H2803KC/TENPO", "H2803KC/TANMATU", "H2803KC/TANTO",
                                       "H2803KC/PDF_PATH", "H2803KC/SYOHN_TENPO_LOCK",
                                       "DB/HOST", "DB/PORT", "DB/DATABASE", "DB/USER", "DB/PASSWORD"}
-            strValue = fncGetIni(strLines, strKey.Split("/"c)(0), strKey.Split("/"c)(1))
+            Dim strPart() As String = strKey.Split("/"c)
+            Dim strValue As String = fncGetIni(strLines, strPart(0), strPart(1))
             If strValue = "" Then
                 MessageBox.Show("設定ファイルに " & strKey & " がありません" & vbCrLf & strPath, "確認",
                                 MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
