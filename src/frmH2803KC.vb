@@ -26,6 +26,9 @@ Public Class frmH2803KC
 
     End Function
 
+    ' The store the grid's rows were searched with; the slip lines are read under it.
+    Private mintH_TENPO As Integer
+
     '****************************************************************
     '*　　機能：フォームロード時の処理
     '****************************************************************
@@ -386,6 +389,7 @@ Public Class frmH2803KC
 
         '明細クリア
         mrsDenp.Rows.Clear()
+        mintH_TENPO = intH_TENPO
         mrsDenp.RowCount = 0
         ' RowCount is set to 0 first so that no row from an earlier search survives. Grid row i
         ' then matches result row i.
@@ -951,9 +955,8 @@ Public Class frmH2803KC
         strSQL.AppendLine("   AND M.S_DATE = " + strSDATE)
         strSQL.AppendLine("   AND M.DENP = " + strDENP)
         strSQL.AppendLine("   AND M.REGNO = " + strREGNO)
-        ' The store is read from txtTenpo when the button is clicked, so it has to match the store
-        ' the list was searched with.
-        strSQL.AppendLine("   AND M.TENPO = " & fncCheck_CInt(txtTenpo.Text))
+        ' The store is the one the list was searched with, not what txtTenpo holds now.
+        strSQL.AppendLine("   AND M.TENPO = " & mintH_TENPO)
         strSQL.AppendLine(" ORDER BY M.GYO ")
 
         '抽出SQL実行
@@ -973,6 +976,7 @@ Public Class frmH2803KC
         End With
 
         frmmeisai.ShowDialog()
+        frmmeisai.Dispose()
 
         Me.Refresh()
 
