@@ -115,26 +115,25 @@ Public Class frmH2803KC
     '****************************************************************
     Private Sub frmH2803KC_KeyDown(sender As Object, e As KeyEventArgs) Handles MyBase.KeyDown
 
-        ' KeyCode values follow the Keys enum, from 112 for F1 to 122 for F11. F4, F8, F9 and
-        ' Shift do nothing here. A key acts only while its button is visible and enabled, so
-        ' hiding a button also turns off its key. KeyPreview is True, so the form sees these keys
-        ' before the focused control.
-        If e.KeyCode = 112 Then         'F1
+        ' F4, F8, F9 and Shift do nothing here. A key acts only while its button is visible and
+        ' enabled, so hiding a button also turns off its key. KeyPreview is True, so the form sees
+        ' these keys before the focused control.
+        If e.KeyCode = Keys.F1 Then
             If btn01.Visible And btn01.Enabled = True Then Call btn01_Click(sender, e)
-        ElseIf e.KeyCode = 113 Then     'F2
+        ElseIf e.KeyCode = Keys.F2 Then
             If btn02.Visible And btn02.Enabled = True Then Call btn02_Click(sender, e)
-        ElseIf e.KeyCode = 114 Then     'F3
+        ElseIf e.KeyCode = Keys.F3 Then
             If btn03.Visible And btn03.Enabled = True Then Call btn03_Click(sender, e)
-        ElseIf e.KeyCode = 115 Then     'F4
-        ElseIf e.KeyCode = 116 Then     'F5
+        ElseIf e.KeyCode = Keys.F4 Then
+        ElseIf e.KeyCode = Keys.F5 Then
             If btn05.Visible And btn05.Enabled = True Then Call btn05_Click(sender, e)
-        ElseIf e.KeyCode = 118 Then     'F7
+        ElseIf e.KeyCode = Keys.F7 Then
             If btn07.Visible And btn07.Enabled = True Then Call btn07_Click(sender, e)
-        ElseIf e.KeyCode = 119 Then     'F8
-        ElseIf e.KeyCode = 120 Then     'F9
-        ElseIf e.KeyCode = 122 Then     'F11
+        ElseIf e.KeyCode = Keys.F8 Then
+        ElseIf e.KeyCode = Keys.F9 Then
+        ElseIf e.KeyCode = Keys.F11 Then
             If btn11.Visible And btn11.Enabled = True Then Call btn11_Click(sender, e)
-        ElseIf e.KeyCode = 16 Then       'SHIFTKEY
+        ElseIf e.KeyCode = Keys.ShiftKey Then
         End If
 
     End Sub
