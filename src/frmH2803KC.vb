@@ -200,7 +200,7 @@ Public Class frmH2803KC
         lblMessage.Text = "レポートデータの編集中・・・"
         lblMessage.Refresh()
 
-        eraly: rptObj = New rptSITZ(mrsDenp)
+        rptObj = New rptSITZ(mrsDenp)
         rptObj.Document.Printer.Landscape = True
         frmView.Viewer1.Document = rptObj.Document
         rptObj.Run()
@@ -239,7 +239,7 @@ Public Class frmH2803KC
         lblMessage.Text = "ＰＤＦデータの編集中・・・"
         lblMessage.Refresh()
 
-        eraly: rptObj = New rptSITZ(mrsDenp)
+        rptObj = New rptSITZ(mrsDenp)
         rptObj.Document.Printer.Landscape = True
         frmView.Viewer1.Document = rptObj.Document
         ' The report is run before the export so that its Document holds the pages.
