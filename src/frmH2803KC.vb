@@ -291,7 +291,7 @@ Public Class frmH2803KC
 
         objTable = New DataTable
 
-        Dim strSDATE As String = ""
+        Dim strMAEUKECD As String = ""
 
         'ラジオボタンチェック
         Dim strSETTYPE As String
@@ -429,8 +429,8 @@ Public Class frmH2803KC
                 ' MAEUKECD is padded to 20 digits and split into groups of 5-5-4-6. Each Insert
                 ' counts the hyphens added before it, so 11 and 16 are positions in the lengthened
                 ' string. For example, 12345678901234567890 becomes "12345-67890-1234-567890".
-                strSDATE = objTemp.ToString.PadLeft(20, "0")
-                .Cells("MAEUKECD").Value = strSDATE.ToString.Insert(5, "-").Insert(11, "-").Insert(16, "-")
+                strMAEUKECD = objTemp.ToString.PadLeft(20, "0")
+                .Cells("MAEUKECD").Value = strMAEUKECD.Insert(5, "-").Insert(11, "-").Insert(16, "-")
 
                 'ステータス
                 objDT = CInt(objTable.Rows(i)("KUBN"))
