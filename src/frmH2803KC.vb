@@ -922,7 +922,6 @@ Public Class frmH2803KC
         '変数の定義
         Dim objTable As DataTable                       'データセット格納用
         Dim strSQL As New System.Text.StringBuilder     'SQL文格納
-        Dim i As Integer = -1
 
         objTable = New DataTable
 
